@@ -1,0 +1,38 @@
+Public Class Formbiteforce
+    Private Sub Formbiteforce_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Tlstrp1.fn.Text = "biteforce"
+    End Sub
+
+    Private Sub Btnrun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnrun.Click
+        act()
+    End Sub
+    Private Sub TxtBx_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBxa.KeyDown, TxtBxb.KeyDown, TxtBxc.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            act()
+        End If
+    End Sub
+    ''' <summary>
+    ''' The bite force by the lever rule: the muscle force times the in-lever over the out-lever,
+    ''' to a whole newton.
+    ''' </summary>
+    Private Sub act()
+        Dim a As Double = TxtBxa.Text
+        If a <= 0 Then
+            GoTo j
+        End If
+        Dim b As Double = TxtBxb.Text
+        If b <= 0 Then
+            GoTo j
+        End If
+        Dim c As Double = TxtBxc.Text
+        If c <= 0 Then
+            GoTo j
+        End If
+
+        TxtBxr.Text = Math.Round(a * b / c) & "N"
+        Exit Sub
+
+j:
+        MessageBox.Show("error!!!", "error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+End Class
