@@ -55,9 +55,9 @@ Public Class Formdoubleeye
         End If
         Dim r As Double = d / b
 
-        ' Atan gives radians, and 28.6497889756 is half of 180/π, so this yields half the angle in
+        ' Atan gives radians, and 28.6478897565 is half of 180/π, so this yields half the angle in
         ' degrees.
-        r = Atan(r) * 28.6497889756
+        r = Atan(r) * 28.6478897565
         ' Scaling by 40, rounding, then dividing by 10 gives twice that angle to one decimal: a=3,
         ' b=2, c=1 gives d=2, 22.5 here, then 900, then 90.0°.
         r = r * 40
