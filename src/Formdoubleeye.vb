@@ -23,10 +23,11 @@ Public Class Formdoubleeye
         End If
     End Sub
     ''' <summary>
-    ''' Each value is checked before the next is read, so the first non-positive one goes straight
-    ''' to the error box.
+    ''' Each value is checked before the next is read, so the first one that is no number or not
+    ''' positive goes straight to the error box.
     ''' </summary>
     Private Sub act()
+        If Not IsNumeric(TxtBxa.Text) Then GoTo j
         Dim a As Double = TxtBxa.Text
 
 
@@ -34,12 +35,14 @@ Public Class Formdoubleeye
             GoTo j
 
         End If
+        If Not IsNumeric(TxtBxb.Text) Then GoTo j
         Dim b As Double = TxtBxb.Text
 
 
         If b <= 0 Then
             GoTo j
         End If
+        If Not IsNumeric(TxtBxc.Text) Then GoTo j
         Dim c As Double = TxtBxc.Text
 
 

@@ -16,14 +16,17 @@ Public Class Formsize
     ''' known animal's bone, to one decimal.
     ''' </summary>
     Private Sub act()
+        If Not IsNumeric(TxtBxa.Text) Then GoTo j
         Dim a As Double = TxtBxa.Text
         If a <= 0 Then
             GoTo j
         End If
+        If Not IsNumeric(TxtBxb.Text) Then GoTo j
         Dim b As Double = TxtBxb.Text
         If b <= 0 Then
             GoTo j
         End If
+        If Not IsNumeric(TxtBxc.Text) Then GoTo j
         Dim c As Double = TxtBxc.Text
         If c <= 0 Then
             GoTo j

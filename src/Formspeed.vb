@@ -16,10 +16,12 @@ Public Class Formspeed
     ''' g = 9.8, shown in km/h to one decimal.
     ''' </summary>
     Private Sub act()
+        If Not IsNumeric(TxtBxa.Text) Then GoTo j
         Dim a As Double = TxtBxa.Text
         If a <= 0 Then
             GoTo j
         End If
+        If Not IsNumeric(TxtBxb.Text) Then GoTo j
         Dim b As Double = TxtBxb.Text
         If b <= 0 Then
             GoTo j

@@ -95,8 +95,8 @@ Public Class ScreensTests
         Assert.Equal(0, Application.OpenForms.Count)
     End Sub
 
-    ' The bad values reach the "error!!!" box through 확인 and leave the result empty; the good ones give
-    ' the result through Enter.
+    ' The bad values, and then a first box that holds no number, reach the "error!!!" box through 확인 and
+    ' leave the result empty; the good ones give the result through Enter.
     <Theory>
     <InlineData("Formdoubleeye", "1 2 3", "8 9 1", "75.7°")>
     <InlineData("Formspeed", "4 0", "4 2", "12.7km/h")>
@@ -105,6 +105,7 @@ Public Class ScreensTests
     Public Sub CalculatorGivesItsResultOrTheErrorBox(ByVal name As String, ByVal bad As String, ByVal good As String, ByVal result As String)
         Dim screen As Form = CallByName(dino__6.My.Forms, name, CallType.Get)
         Assert.Equal("error", Calc(screen, bad, False))
+        Assert.Equal("error", Calc(screen, "x", False))
         Assert.Equal("", screen.Controls.Find("TxtBxr", True)(0).Text)
         Assert.Null(Calc(screen, good, True))
         Assert.Equal(result, screen.Controls.Find("TxtBxr", True)(0).Text)
