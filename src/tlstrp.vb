@@ -53,7 +53,7 @@ Public Class tlstrp
     ''' matching no case hides nothing. "age" hides the whole 사전 button because 시대별 is its only
     ''' entry.
     ''' </summary>
-    Private Sub ToolStrip1_load(sender As Object, e As EventArgs) Handles fn.TextChanged
+    Private Sub fn_TextChanged(sender As Object, e As EventArgs) Handles fn.TextChanged
         If fn.Text = "1" Then
             홈ToolStripMenuItem.Visible = False
             gohome.Visible = False
