@@ -30,7 +30,7 @@ Partial Class tlstrp
         Me.ToolStripspeed = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripsize = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripbiteforce = New System.Windows.Forms.ToolStripMenuItem()
-        Me.toolstripbuttondob = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripdoubleeye = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSplitButton1 = New System.Windows.Forms.ToolStripSplitButton()
         Me.ToolStripage = New System.Windows.Forms.ToolStripMenuItem()
         Me.TlStpBtnexit = New System.Windows.Forms.ToolStripButton()
@@ -66,7 +66,7 @@ Partial Class tlstrp
         'ToolStripSplitmainButton1
         '
         Me.ToolStripSplitmainButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitmainButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripspeed, Me.ToolStripsize, Me.ToolStripbiteforce, Me.toolstripbuttondob})
+        Me.ToolStripSplitmainButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripspeed, Me.ToolStripsize, Me.ToolStripbiteforce, Me.ToolStripdoubleeye})
         Me.ToolStripSplitmainButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitmainButton1.Name = "ToolStripSplitmainButton1"
         Me.ToolStripSplitmainButton1.Size = New System.Drawing.Size(59, 22)
@@ -93,12 +93,12 @@ Partial Class tlstrp
         Me.ToolStripbiteforce.Size = New System.Drawing.Size(165, 22)
         Me.ToolStripbiteforce.Text = "치악력"
         '
-        'toolstripbuttondob
+        'ToolStripdoubleeye
         '
-        Me.toolstripbuttondob.Name = "toolstripbuttondob"
-        Me.toolstripbuttondob.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
-        Me.toolstripbuttondob.Size = New System.Drawing.Size(165, 22)
-        Me.toolstripbuttondob.Text = "양안시야"
+        Me.ToolStripdoubleeye.Name = "ToolStripdoubleeye"
+        Me.ToolStripdoubleeye.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
+        Me.ToolStripdoubleeye.Size = New System.Drawing.Size(165, 22)
+        Me.ToolStripdoubleeye.Text = "양안시야"
         '
         'ToolStripSplitButton1
         '
@@ -152,7 +152,7 @@ Partial Class tlstrp
     Friend WithEvents ToolStripspeed As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripsize As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripbiteforce As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents toolstripbuttondob As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripdoubleeye As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents ToolStripage As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TlStpBtnexit As System.Windows.Forms.ToolStripButton

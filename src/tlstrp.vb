@@ -16,7 +16,7 @@ Public Class tlstrp
     Private Sub ToolStripage_Click(sender As Object, e As EventArgs) Handles ToolStripage.Click
         formage.Show()
     End Sub
-    Private Sub toolstripbuttondob_Click(sender As Object, e As EventArgs) Handles toolstripbuttondob.Click
+    Private Sub ToolStripdoubleeye_Click(sender As Object, e As EventArgs) Handles ToolStripdoubleeye.Click
         Formdoubleeye.Show()
     End Sub
 
@@ -66,7 +66,7 @@ Public Class tlstrp
             ToolStripbiteforce.Visible = False
         End If
         If fn.Text = "doubleeye" Then
-            toolstripbuttondob.Visible = False
+            ToolStripdoubleeye.Visible = False
         End If
         If fn.Text = "size" Then
             ToolStripsize.Visible = False

@@ -57,7 +57,7 @@ Public Class ScreensTests
         Dim forms = dino__6.My.Forms
         forms.Form1.Show()
         Dim t = forms.Form1.Tlstrp1
-        For Each item In {t.ToolStripspeed, t.ToolStripsize, t.ToolStripbiteforce, t.toolstripbuttondob, t.ToolStripage}
+        For Each item In {t.ToolStripspeed, t.ToolStripsize, t.ToolStripbiteforce, t.ToolStripdoubleeye, t.ToolStripage}
             item.PerformClick()
             item.PerformClick()
         Next
@@ -78,7 +78,7 @@ Public Class ScreensTests
         Assert.True(forms.Formspeed.Tlstrp1.ToolStripsize.Available And forms.Formspeed.Tlstrp1.gohome.Available)
         Assert.False(forms.Formsize.Tlstrp1.ToolStripsize.Available)
         Assert.False(forms.Formbiteforce.Tlstrp1.ToolStripbiteforce.Available)
-        Assert.False(forms.Formdoubleeye.Tlstrp1.toolstripbuttondob.Available)
+        Assert.False(forms.Formdoubleeye.Tlstrp1.ToolStripdoubleeye.Available)
         Assert.False(forms.formage.Tlstrp1.ToolStripSplitButton1.Available)
         Assert.True(forms.formage.Tlstrp1.ToolStripSplitmainButton1.Available)
     End Sub
